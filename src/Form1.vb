@@ -57,12 +57,11 @@ Public Class Form1
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim label As Bitmap = My.Resources.okurijyou
         Dim x As Integer = e.MarginBounds.Left
         Dim y As Integer = e.MarginBounds.Top
         Dim d As data = so(page)
-        e.Graphics.DrawImage(label, x, y, label.Width, label.Height)
-        Using f As New Font(Font.FontFamily, 14)
+        Using label As Bitmap = My.Resources.okurijyou, f As New Font(Font.FontFamily, 14)
+            e.Graphics.DrawImage(label, x, y, label.Width, label.Height)
             e.Graphics.DrawString(d.yuu, f, Brushes.Black, x + 40, y + 40)
             e.Graphics.DrawString(d.add1, f, Brushes.Black, x + 40, y + 90)
             e.Graphics.DrawString(d.add2, f, Brushes.Black, x + 40, y + 140)
